@@ -43,10 +43,10 @@ Partial Public Class WebBrowser
         Try
             'IMPEN bestanden verwijderen
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "/map1.htm") = True Then
-                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "/map1.htm", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "/map1.htm")
             End If
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "/map2.htm") = True Then
-                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "/map2.htm", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "/map2.htm")
             End If
             'Instellingen opslaan
             Dim inhoud As String
@@ -370,7 +370,7 @@ Partial Public Class WebBrowser
     Private Sub WebBrowser1_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         'IMPEN bestand map1.htm verwijderen
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath + "/map1.htm") Then
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "/map1.htm", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "/map1.htm")
         End If
     End Sub
 

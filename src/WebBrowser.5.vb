@@ -6,7 +6,7 @@ Partial Public Class WebBrowser
     ''' </summary>
     Private Sub WebBrowser2_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser2.DocumentCompleted
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "/map2.htm") = True Then
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "/map2.htm", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "/map2.htm")
         End If
         map2Geladen = True
     End Sub

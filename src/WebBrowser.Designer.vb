@@ -5,6 +5,708 @@ Partial Class WebBrowser
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
+        Me.WebBrowser2 = New System.Windows.Forms.WebBrowser()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox5 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox6 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox8 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox9 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox10 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox11 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox12 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox13 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox14 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox15 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox16 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox17 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox18 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox19 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox20 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox21 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox22 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox23 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox24 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox25 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox26 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox27 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox28 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox29 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox30 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox31 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox32 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox33 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox34 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox35 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox36 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox37 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox38 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox39 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox40 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox41 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox42 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox43 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox44 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox45 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox46 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox47 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox48 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox49 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox50 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox51 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox52 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox53 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox54 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox55 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox56 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox57 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox58 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox59 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox60 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox61 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox62 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox63 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox64 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox65 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox66 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox67 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox68 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox69 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox70 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox71 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox72 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox73 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox74 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox75 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox76 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox77 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox78 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox79 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox80 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox81 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox82 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox83 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox84 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox85 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox86 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox87 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox88 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox89 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox90 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox91 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox92 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox93 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox94 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox95 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox96 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox97 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox98 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox99 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox100 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox101 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox102 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox103 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox104 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox105 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox106 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox107 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox108 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox109 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox110 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox111 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox112 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox113 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox114 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox115 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox116 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox117 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox118 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox119 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox120 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox121 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox122 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox123 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox124 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox125 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox126 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox127 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox128 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox129 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox130 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox131 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox132 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox133 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox134 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox135 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox136 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox137 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox138 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox139 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox140 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox141 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox142 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox143 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox144 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox145 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox146 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox147 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox148 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox149 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox150 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox151 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox152 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox153 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox154 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox155 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox156 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox157 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox158 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox159 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox160 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox161 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox162 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox163 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox164 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox165 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox166 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox167 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox168 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox169 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox170 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox171 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox172 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox173 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox174 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox175 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox176 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox177 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox178 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox179 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox180 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox181 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox182 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox183 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox184 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox185 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox186 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox187 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox188 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox189 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox190 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox191 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox192 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox193 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox194 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox195 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox196 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox197 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox198 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox199 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox200 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox201 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox202 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox203 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox204 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox205 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox206 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox207 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox208 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox209 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox210 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox211 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox212 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox213 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox214 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox215 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox216 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox217 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox218 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox219 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox220 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox221 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox222 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox223 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox224 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox225 = New System.Windows.Forms.PictureBox()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.txbMarkerLat = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txbMarkerLong = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtZoom = New System.Windows.Forms.TextBox()
+        Me.btnOmhoog = New System.Windows.Forms.Button()
+        Me.btnLinks = New System.Windows.Forms.Button()
+        Me.btnRechts = New System.Windows.Forms.Button()
+        Me.gtnOmlaag = New System.Windows.Forms.Button()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.rbnM = New System.Windows.Forms.RadioButton()
+        Me.rbnS = New System.Windows.Forms.RadioButton()
+        Me.rbnT = New System.Windows.Forms.RadioButton()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.txbMap = New System.Windows.Forms.TextBox()
+        Me.btnMap = New System.Windows.Forms.Button()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.rbnPng = New System.Windows.Forms.RadioButton()
+        Me.rbnJpg = New System.Windows.Forms.RadioButton()
+        Me.cbxOverschrijven = New System.Windows.Forms.CheckBox()
+        Me.btnLaden = New System.Windows.Forms.Button()
+        Me.btnSave = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.pnlStop = New System.Windows.Forms.Panel()
+        Me.lblWacht = New System.Windows.Forms.Label()
+        Me.pbrStop = New System.Windows.Forms.ProgressBar()
+        Me.btnStop = New System.Windows.Forms.Button()
+        Me.lblBrowser1 = New System.Windows.Forms.Label()
+        Me.lblBrowser2 = New System.Windows.Forms.Label()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.pnlStop.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'WebBrowser1
+        '
+        Me.WebBrowser1.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.WebBrowser1.ScrollBarsEnabled = False
+        Me.WebBrowser1.Location = New System.Drawing.Point(0, 0)
+        Me.WebBrowser1.Name = "WebBrowser1"
+        Me.WebBrowser1.Size = New System.Drawing.Size(400, 394)
+        Me.WebBrowser1.TabIndex = 0
+        '
+        'WebBrowser2
+        '
+        Me.WebBrowser2.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.WebBrowser2.ScrollBarsEnabled = False
+        Me.WebBrowser2.Location = New System.Drawing.Point(0, 500)
+        Me.WebBrowser2.Name = "WebBrowser2"
+        Me.WebBrowser2.Size = New System.Drawing.Size(3840, 3940)
+        Me.WebBrowser2.TabIndex = 1
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.txbMarkerLat)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.txbMarkerLong)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Controls.Add(Me.txtZoom)
+        Me.GroupBox1.Location = New System.Drawing.Point(3, 396)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(145, 86)
+        Me.GroupBox1.TabIndex = 2
+        Me.GroupBox1.Text = "Marker"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(6, 18)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(40, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Lat:"
+        '
+        'txbMarkerLat
+        '
+        Me.txbMarkerLat.Location = New System.Drawing.Point(50, 15)
+        Me.txbMarkerLat.Name = "txbMarkerLat"
+        Me.txbMarkerLat.Size = New System.Drawing.Size(88, 20)
+        Me.txbMarkerLat.TabIndex = 1
+        Me.txbMarkerLat.Text = "52.0907"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(6, 41)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(40, 13)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Lng:"
+        '
+        'txbMarkerLong
+        '
+        Me.txbMarkerLong.Location = New System.Drawing.Point(50, 38)
+        Me.txbMarkerLong.Name = "txbMarkerLong"
+        Me.txbMarkerLong.Size = New System.Drawing.Size(88, 20)
+        Me.txbMarkerLong.TabIndex = 3
+        Me.txbMarkerLong.Text = "5.1214"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(6, 64)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(40, 13)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = "Zoom:"
+        '
+        'txtZoom
+        '
+        Me.txtZoom.Location = New System.Drawing.Point(50, 61)
+        Me.txtZoom.Name = "txtZoom"
+        Me.txtZoom.Size = New System.Drawing.Size(40, 20)
+        Me.txtZoom.TabIndex = 5
+        Me.txtZoom.Text = "12"
+        '
+        'btnOmhoog
+        '
+        Me.btnOmhoog.Image = Global.GoogleMapsTilesGrabber.My.Resources.Resources.PijlB
+        Me.btnOmhoog.UseVisualStyleBackColor = True
+        Me.btnOmhoog.Location = New System.Drawing.Point(176, 398)
+        Me.btnOmhoog.Name = "btnOmhoog"
+        Me.btnOmhoog.Size = New System.Drawing.Size(24, 24)
+        Me.btnOmhoog.TabIndex = 3
+        '
+        'btnLinks
+        '
+        Me.btnLinks.Image = Global.GoogleMapsTilesGrabber.My.Resources.Resources.PijlL
+        Me.btnLinks.UseVisualStyleBackColor = True
+        Me.btnLinks.Location = New System.Drawing.Point(151, 423)
+        Me.btnLinks.Name = "btnLinks"
+        Me.btnLinks.Size = New System.Drawing.Size(24, 24)
+        Me.btnLinks.TabIndex = 4
+        '
+        'btnRechts
+        '
+        Me.btnRechts.Image = Global.GoogleMapsTilesGrabber.My.Resources.Resources.PijlR
+        Me.btnRechts.UseVisualStyleBackColor = True
+        Me.btnRechts.Location = New System.Drawing.Point(201, 423)
+        Me.btnRechts.Name = "btnRechts"
+        Me.btnRechts.Size = New System.Drawing.Size(24, 24)
+        Me.btnRechts.TabIndex = 5
+        '
+        'gtnOmlaag
+        '
+        Me.gtnOmlaag.Image = Global.GoogleMapsTilesGrabber.My.Resources.Resources.PijlO
+        Me.gtnOmlaag.UseVisualStyleBackColor = True
+        Me.gtnOmlaag.Location = New System.Drawing.Point(176, 448)
+        Me.gtnOmlaag.Name = "gtnOmlaag"
+        Me.gtnOmlaag.Size = New System.Drawing.Size(24, 24)
+        Me.gtnOmlaag.TabIndex = 6
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.rbnM)
+        Me.GroupBox2.Controls.Add(Me.rbnS)
+        Me.GroupBox2.Controls.Add(Me.rbnT)
+        Me.GroupBox2.Location = New System.Drawing.Point(232, 396)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(120, 70)
+        Me.GroupBox2.TabIndex = 7
+        Me.GroupBox2.Text = "Kaarttype / Map type"
+        '
+        'rbnM
+        '
+        Me.rbnM.AutoSize = True
+        Me.rbnM.Checked = True
+        Me.rbnM.Tag = "G_NORMAL_MAP"
+        Me.rbnM.TabStop = True
+        Me.rbnM.UseVisualStyleBackColor = True
+        Me.rbnM.Location = New System.Drawing.Point(6, 16)
+        Me.rbnM.Name = "rbnM"
+        Me.rbnM.Size = New System.Drawing.Size(108, 17)
+        Me.rbnM.TabIndex = 0
+        Me.rbnM.Text = "Kaart / Map"
+        '
+        'rbnS
+        '
+        Me.rbnS.AutoSize = True
+        Me.rbnS.Tag = "G_SATELLITE_MAP"
+        Me.rbnS.UseVisualStyleBackColor = True
+        Me.rbnS.Location = New System.Drawing.Point(6, 33)
+        Me.rbnS.Name = "rbnS"
+        Me.rbnS.Size = New System.Drawing.Size(108, 17)
+        Me.rbnS.TabIndex = 1
+        Me.rbnS.Text = "Satelliet / Satellite"
+        '
+        'rbnT
+        '
+        Me.rbnT.AutoSize = True
+        Me.rbnT.Tag = "G_HYBRID_MAP"
+        Me.rbnT.UseVisualStyleBackColor = True
+        Me.rbnT.Location = New System.Drawing.Point(6, 50)
+        Me.rbnT.Name = "rbnT"
+        Me.rbnT.Size = New System.Drawing.Size(108, 17)
+        Me.rbnT.TabIndex = 2
+        Me.rbnT.Text = "Hybride / Hybrid"
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.Label14)
+        Me.GroupBox3.Controls.Add(Me.txbMap)
+        Me.GroupBox3.Controls.Add(Me.btnMap)
+        Me.GroupBox3.Controls.Add(Me.Label6)
+        Me.GroupBox3.Controls.Add(Me.rbnPng)
+        Me.GroupBox3.Controls.Add(Me.rbnJpg)
+        Me.GroupBox3.Controls.Add(Me.cbxOverschrijven)
+        Me.GroupBox3.Location = New System.Drawing.Point(358, 396)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(330, 70)
+        Me.GroupBox3.TabIndex = 8
+        Me.GroupBox3.Text = "Opslaan / Save"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(6, 18)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(70, 13)
+        Me.Label14.TabIndex = 0
+        Me.Label14.Text = "Map / Folder:"
+        '
+        'txbMap
+        '
+        Me.txbMap.Location = New System.Drawing.Point(80, 15)
+        Me.txbMap.Name = "txbMap"
+        Me.txbMap.Size = New System.Drawing.Size(210, 20)
+        Me.txbMap.TabIndex = 1
+        Me.txbMap.Text = ""
+        '
+        'btnMap
+        '
+        Me.btnMap.UseVisualStyleBackColor = True
+        Me.btnMap.Location = New System.Drawing.Point(294, 13)
+        Me.btnMap.Name = "btnMap"
+        Me.btnMap.Size = New System.Drawing.Size(30, 23)
+        Me.btnMap.TabIndex = 2
+        Me.btnMap.Text = "..."
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(6, 44)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(70, 13)
+        Me.Label6.TabIndex = 3
+        Me.Label6.Text = "Type:"
+        '
+        'rbnPng
+        '
+        Me.rbnPng.AutoSize = True
+        Me.rbnPng.Checked = True
+        Me.rbnPng.TabStop = True
+        Me.rbnPng.UseVisualStyleBackColor = True
+        Me.rbnPng.Location = New System.Drawing.Point(80, 42)
+        Me.rbnPng.Name = "rbnPng"
+        Me.rbnPng.Size = New System.Drawing.Size(50, 17)
+        Me.rbnPng.TabIndex = 4
+        Me.rbnPng.Text = "PNG"
+        '
+        'rbnJpg
+        '
+        Me.rbnJpg.AutoSize = True
+        Me.rbnJpg.UseVisualStyleBackColor = True
+        Me.rbnJpg.Location = New System.Drawing.Point(135, 42)
+        Me.rbnJpg.Name = "rbnJpg"
+        Me.rbnJpg.Size = New System.Drawing.Size(50, 17)
+        Me.rbnJpg.TabIndex = 5
+        Me.rbnJpg.Text = "JPG"
+        '
+        'cbxOverschrijven
+        '
+        Me.cbxOverschrijven.AutoSize = True
+        Me.cbxOverschrijven.UseVisualStyleBackColor = True
+        Me.cbxOverschrijven.Location = New System.Drawing.Point(190, 43)
+        Me.cbxOverschrijven.Name = "cbxOverschrijven"
+        Me.cbxOverschrijven.Size = New System.Drawing.Size(134, 17)
+        Me.cbxOverschrijven.TabIndex = 6
+        Me.cbxOverschrijven.Text = "Overschrijven / Overwrite"
+        '
+        'btnLaden
+        '
+        Me.btnLaden.UseVisualStyleBackColor = True
+        Me.btnLaden.Location = New System.Drawing.Point(694, 400)
+        Me.btnLaden.Name = "btnLaden"
+        Me.btnLaden.Size = New System.Drawing.Size(94, 36)
+        Me.btnLaden.TabIndex = 9
+        Me.btnLaden.Text = "Laden / Load"
+        '
+        'btnSave
+        '
+        Me.btnSave.UseVisualStyleBackColor = True
+        Me.btnSave.Location = New System.Drawing.Point(694, 440)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(94, 36)
+        Me.btnSave.TabIndex = 10
+        Me.btnSave.Text = "Opslaan / Save"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(232, 468)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(120, 13)
+        Me.Label4.TabIndex = 11
+        Me.Label4.Text = "Tiles: 15 x 15"
+        '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.LinkLabel1.Location = New System.Drawing.Point(358, 468)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(330, 14)
+        Me.LinkLabel1.TabIndex = 12
+        Me.LinkLabel1.Text = "www.mapmaker.example"
+        '
+        'pnlStop
+        '
+        Me.pnlStop.Controls.Add(Me.lblWacht)
+        Me.pnlStop.Controls.Add(Me.pbrStop)
+        Me.pnlStop.Controls.Add(Me.btnStop)
+        Me.pnlStop.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlStop.Visible = False
+        Me.pnlStop.Location = New System.Drawing.Point(246, 150)
+        Me.pnlStop.Name = "pnlStop"
+        Me.pnlStop.Size = New System.Drawing.Size(300, 100)
+        Me.pnlStop.TabIndex = 13
+        '
+        'lblWacht
+        '
+        Me.lblWacht.Location = New System.Drawing.Point(10, 8)
+        Me.lblWacht.Name = "lblWacht"
+        Me.lblWacht.Size = New System.Drawing.Size(280, 30)
+        Me.lblWacht.TabIndex = 0
+        Me.lblWacht.Text = "Even geduld, de tiles worden geladen..." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Please wait, loading the tiles..."
+        '
+        'pbrStop
+        '
+        Me.pbrStop.Style = System.Windows.Forms.ProgressBarStyle.Marquee
+        Me.pbrStop.Location = New System.Drawing.Point(10, 42)
+        Me.pbrStop.Name = "pbrStop"
+        Me.pbrStop.Size = New System.Drawing.Size(280, 20)
+        Me.pbrStop.TabIndex = 1
+        '
+        'btnStop
+        '
+        Me.btnStop.UseVisualStyleBackColor = True
+        Me.btnStop.Location = New System.Drawing.Point(110, 68)
+        Me.btnStop.Name = "btnStop"
+        Me.btnStop.Size = New System.Drawing.Size(80, 24)
+        Me.btnStop.TabIndex = 2
+        Me.btnStop.Text = "Stop"
+        '
+        'lblBrowser1
+        '
+        Me.lblBrowser1.Visible = False
+        Me.lblBrowser1.Location = New System.Drawing.Point(0, 0)
+        Me.lblBrowser1.Name = "lblBrowser1"
+        Me.lblBrowser1.Size = New System.Drawing.Size(10, 10)
+        Me.lblBrowser1.TabIndex = 14
+        Me.lblBrowser1.Text = ""
+        '
+        'lblBrowser2
+        '
+        Me.lblBrowser2.Visible = False
+        Me.lblBrowser2.Location = New System.Drawing.Point(0, 0)
+        Me.lblBrowser2.Name = "lblBrowser2"
+        Me.lblBrowser2.Size = New System.Drawing.Size(10, 10)
+        Me.lblBrowser2.TabIndex = 15
+        Me.lblBrowser2.Text = ""
+        Me.ToolTip1.SetToolTip(Me.btnOmhoog, "Blok omhoog / Block up")
+        Me.ToolTip1.SetToolTip(Me.btnLinks, "Blok naar links / Block left")
+        Me.ToolTip1.SetToolTip(Me.btnRechts, "Blok naar rechts / Block right")
+        Me.ToolTip1.SetToolTip(Me.gtnOmlaag, "Blok omlaag / Block down")
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox1)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox2)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox3)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox4)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox5)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox6)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox7)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox8)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox9)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox10)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox11)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox12)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox13)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox14)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox15)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox16)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox17)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox18)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox19)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox20)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox21)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox22)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox23)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox24)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox25)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox26)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox27)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox28)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox29)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox30)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox31)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox32)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox33)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox34)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox35)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox36)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox37)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox38)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox39)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox40)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox41)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox42)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox43)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox44)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox45)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox46)
+        Me.FlowLayoutPanel1.Controls.Add(Me.PictureBox47)
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.Controls.Add(Me.btnLinks)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Controls.Add(Me.WebBrowser1)
+        Me.Controls.Add(Me.WebBrowser2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.btnLaden)
+        Me.Controls.Add(Me.btnSave)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.lblBrowser1)
+        Me.Controls.Add(Me.lblBrowser2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "WebBrowser"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Google Maps Tiles Grabber"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox3.ResumeLayout(False)
+        Me.pnlStop.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox3.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         '
         'FlowLayoutPanel1
