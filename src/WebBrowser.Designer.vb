@@ -290,10 +290,11 @@ Partial Class WebBrowser
         '
         Me.WebBrowser2.MinimumSize = New System.Drawing.Size(20, 20)
         Me.WebBrowser2.ScrollBarsEnabled = False
-        Me.WebBrowser2.Location = New System.Drawing.Point(0, 500)
+        Me.WebBrowser2.Location = New System.Drawing.Point(0, 0)
         Me.WebBrowser2.Name = "WebBrowser2"
         Me.WebBrowser2.Size = New System.Drawing.Size(3840, 3940)
         Me.WebBrowser2.TabIndex = 1
+        Me.WebBrowser2.Visible = False
         '
         'GroupBox1
         '
@@ -605,7 +606,25 @@ Partial Class WebBrowser
         Me.lblBrowser1.Name = "lblBrowser1"
         Me.lblBrowser1.Size = New System.Drawing.Size(10, 10)
         Me.lblBrowser1.TabIndex = 14
-        Me.lblBrowser1.Text = ""
+        Me.lblBrowser1.Text = "<html>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<head>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<meta http-equiv=""content-type"" content=""text/html; charset=utf-8""/>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<title>map1</title>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<script src=""KKKKK"" type=""text/javascript""></script>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</head>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<body style=""margin: 0px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<div id=""map"" style=""position: absolute; left: 0px; top: 0px; width: 400px; height: 394px""></div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<script type=""text/javascript"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "var map = new GMap2(document.getElementById(""map""));" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "map.setCenter(new GLatLng(LATLATLAT, LNGLNGLNG), ZZZZZ, TTTTT);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "var marker = new GMarker(map.getCenter());" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "map.addOverlay(marker);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "function N() { marker.setLatLng(map.getCenter()); }" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "function C() { var p = marker.getLatLng(); return p.lat() + "";"" + p.lng(); }" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "function Z() { return map.getZoom(); }" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</script>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</html>"
         '
         'lblBrowser2
         '
@@ -614,7 +633,25 @@ Partial Class WebBrowser
         Me.lblBrowser2.Name = "lblBrowser2"
         Me.lblBrowser2.Size = New System.Drawing.Size(10, 10)
         Me.lblBrowser2.TabIndex = 15
-        Me.lblBrowser2.Text = ""
+        Me.lblBrowser2.Text = "<html>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<head>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<meta http-equiv=""content-type"" content=""text/html; charset=utf-8""/>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<title>map2</title>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<script src=""KKKKK"" type=""text/javascript""></script>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</head>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<body style=""margin: 0px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<div id=""map"" style=""position: absolute; left: 0px; top: 0px; width: 3840px; height: 3940px""></div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "<script type=""text/javascript"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "var geladen = false;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "var map = new GMap2(document.getElementById(""map""));" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "GEvent.addListener(map, ""tilesloaded"", function () { geladen = true; });" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "var projectie = TTTTT.getProjection();" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "var p = projectie.fromLatLngToPixel(new GLatLng(LATLATLAT, LNGLNGLNG), ZZZZZ);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "map.setCenter(projectie.fromPixelToLatLng(new GPoint(Math.floor(p.x / 256) * 256 + 128, Math.floor(p.y / 256) * 256 + 128), ZZZZZ), ZZZZZ, TTTTT);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "function G() { return geladen; }" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</script>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "</html>"
         Me.ToolTip1.SetToolTip(Me.btnOmhoog, "Blok omhoog / Block up")
         Me.ToolTip1.SetToolTip(Me.btnLinks, "Blok naar links / Block left")
         Me.ToolTip1.SetToolTip(Me.btnRechts, "Blok naar rechts / Block right")
