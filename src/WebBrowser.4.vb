@@ -306,7 +306,8 @@ Partial Public Class WebBrowser
                 If pic.Tag <> "" Then
                     'Bestand opslaan en filename bepalen
                     Dim tile As String
-                    tile = CStr(folder & pic.Tag & ".png")
+                    ' Image.Save hands the path to GDI+ as it is, so the separators must be the system's.
+                    tile = CStr(folder & pic.Tag & ".png").Replace("\", Path.DirectorySeparatorChar)
                     If rbnJpg.Checked = True Then
                         tile = tile.Replace(".png", ".jpg")
                     End If

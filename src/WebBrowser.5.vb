@@ -94,6 +94,7 @@ Partial Public Class WebBrowser
         ' The label text is the page template. Its placeholders are replaced below before the page
         ' is written to map1.htm.
         Dim InhoudBrowser1 = lblBrowser1.Text
+        InhoudBrowser1 = InhoudBrowser1.Replace("KKKKK", Googlekey)
         InhoudBrowser1 = InhoudBrowser1.Replace("LATLATLAT", txbMarkerLat.Text)
         InhoudBrowser1 = InhoudBrowser1.Replace("LNGLNGLNG", txbMarkerLong.Text)
         ' Val reads only leading digits and gives 0 for empty text.
