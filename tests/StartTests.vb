@@ -13,6 +13,11 @@ Public Class StartTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        SluitAlles(ini)
+    End Sub
+
+    ''' <summary>Closes every open form, as the user would, and removes the ini.</summary>
+    Friend Shared Sub SluitAlles(ini As String)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
