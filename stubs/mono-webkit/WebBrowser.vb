@@ -72,7 +72,7 @@ Namespace Mono.WebKit
         Property TypeName As String Implements IRemotingTypeInfo.TypeName
 
         Function CanCastTo(fromType As Type, o As Object) As Boolean Implements IRemotingTypeInfo.CanCastTo
-            Return fromType.IsAssignableFrom(GetProxiedType()) OrElse fromType Is GetType(INavigation)
+            Return fromType.IsAssignableFrom(GetProxiedType())
         End Function
     End Class
 
@@ -90,7 +90,7 @@ Namespace Mono.WebKit
         End Function
 
         Public Function get_Navigation() As INavigation
-            Return CType(New Engine(GetType(IWebBrowser), Me).Proxy, INavigation)
+            Return CType(New Engine(GetType(INavigation), Me).Proxy, INavigation)
         End Function
 
         Public Function get_Document() As IDocument
