@@ -37,8 +37,13 @@ Module Program
                     context.Response.StatusCode = 404
                     body = {}
             End Select
-            context.Response.OutputStream.Write(body, 0, body.Length)
-            context.Response.Close()
+            Try
+                context.Response.OutputStream.Write(body, 0, body.Length)
+                context.Response.Close()
+            Catch ex As IOException
+                ' The client hung up part way through the answer: that request is lost, and the server goes on.
+                context.Response.Abort()
+            End Try
         Loop
     End Sub
 

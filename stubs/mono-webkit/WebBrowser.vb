@@ -111,7 +111,7 @@ Namespace Mono.WebKit
         End Sub
 
         Private Function Open(url As String) As AngleSharp.Dom.IDocument
-            Dim context = BrowsingContext.[New](Configuration.Default.WithDefaultLoader(New Io.LoaderOptions With {.IsResourceLoadingEnabled = True}).WithJs())
+            Dim context = BrowsingContext.[New](Configuration.Default.WithDefaultLoader().[With](Of Io.IResourceLoader)(Function(c) New ScriptLoader(c)).WithJs())
             Dim address As New Uri(url)
             Dim html = If(address.IsFile, System.IO.File.ReadAllText(address.LocalPath), Nothing)
             Dim document = If(html Is Nothing, context.OpenAsync(url), context.OpenAsync(Sub(r) r.Content(html).Address(url))).Result
@@ -161,6 +161,23 @@ Namespace Mono.WebKit
                 element = element.ParentElement
             Loop
             Return total
+        End Function
+    End Class
+
+    ' The page's resource loader: it fetches the scripts only, and refuses the rest; Open itself downloads
+    ' the images that Paint draws.
+    Friend Class ScriptLoader
+        Inherits Io.DefaultResourceLoader
+
+        Private ReadOnly refused As Io.DefaultResourceLoader
+
+        Sub New(context As IBrowsingContext)
+            MyBase.New(context, Nothing)
+            refused = New Io.DefaultResourceLoader(context, Function(r) False)
+        End Sub
+
+        Public Overrides Function FetchAsync(request As Io.ResourceRequest) As Io.IDownload
+            Return If(TypeOf request.Source Is Html.Dom.IHtmlScriptElement, MyBase.FetchAsync(request), refused.FetchAsync(request))
         End Function
     End Class
 
