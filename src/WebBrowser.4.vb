@@ -175,6 +175,8 @@ Partial Public Class WebBrowser
         ' Script "C" must return "lat;lng". Both parts are parsed with the invariant culture, so
         ' they need a dot as the decimal separator.
         Dim myLatLng() As String = Split(myLatLngRAW, ";")
+        ' Without a loaded map the script returns nothing, and there is no position to load.
+        If myLatLng.Length < 2 Then Exit Sub
         Dim Zoom As String = CStr(WebBrowser1.Document.InvokeScript("Z"))
         txbMarkerLat.Text = myLatLng(0)
         txbMarkerLong.Text = myLatLng(1)
@@ -260,6 +262,7 @@ Partial Public Class WebBrowser
         Dim grfx As Graphics = Graphics.FromImage(target)
         grfx.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighQuality
         grfx.DrawImage(ScreenShot, 0, 0, ScreenShot.Width, ScreenShot.Height)
+        ScreenShot.Dispose()
         'herverdeel screenshot in blokjes
         teller = 0
         ' Rows start at y=50 and step 256, giving 15 rows (50 to 3634) and 15 columns (0 to 3584).
@@ -268,6 +271,7 @@ Partial Public Class WebBrowser
         For y As Integer = 50 To 3889 Step 256
             For x As Integer = 0 To 3839 Step 256
                 Dim targetpart As Bitmap = New Bitmap(256, 256)
+                grfx.Dispose()
                 grfx = Graphics.FromImage(targetpart)
                 ' Drawing the whole capture at (-x, -y) places the 256×256 region at (x, y) into
                 ' the tile bitmap.
@@ -279,12 +283,13 @@ Partial Public Class WebBrowser
         Next
 
         grfx.Dispose()
+        target.Dispose()
         pnlStop.Visible = False
     End Sub
 
 
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
-        ' Any failure ends the whole save without a message, and the tiles after the failing one
+        ' Any failure ends the whole save with a message, and the tiles after the failing one
         ' are not written.
         Try
             'Maken van subfolders + noodzakelijke folders
@@ -346,7 +351,8 @@ Partial Public Class WebBrowser
                     End If
                 End If
             Next
-        Catch
+        Catch ex As Exception
+            MsgBox("FOUT: Kan tiles niet opslaan." + vbNewLine + "ERROR: Can't save Tiles." + vbNewLine + ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

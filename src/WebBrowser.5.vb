@@ -59,8 +59,9 @@ Partial Public Class WebBrowser
         Dim MapZoom As String = WebBrowser1.Document.InvokeScript("Z")
         Dim LatLng, NewLatLng As Mercator.LatLng
         Dim XY As Point
-        ' Script "C" must return "lat;lng" with dot decimals. With fewer than two parts, the index
-        ' below throws.
+        ' Script "C" must return "lat;lng" with dot decimals. Without a loaded map it returns
+        ' nothing, and there is no block to move.
+        If MapLatLng.Length < 2 Then Exit Sub
         NewLatLng.Lat = Double.Parse(MapLatLng(0), System.Globalization.CultureInfo.InvariantCulture)
         NewLatLng.Lng = Double.Parse(MapLatLng(1), System.Globalization.CultureInfo.InvariantCulture)
         ' Any direction other than B, O, R or L leaves XY at (0, 0).

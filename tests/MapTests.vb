@@ -61,6 +61,17 @@ Public Class MapTests
     End Sub
 
     <Fact>
+    Public Sub LoadAndTheArrowsLeaveTheMarkerWithoutAMap()
+        Dim w = Kaart()
+        w.WebBrowser1.DocumentText = "FOUT: Kan kaart niet laden." + vbNewLine + "ERROR: Can't load Map."
+        MapServer.Wacht(Function() w.WebBrowser1.Document IsNot Nothing AndAlso CStr(w.WebBrowser1.Document.InvokeScript("C")) = "")
+        w.btnLaden.PerformClick()
+        w.btnOmhoog.PerformClick()
+        Assert.Equal("48.5", w.txbMarkerLat.Text)
+        Assert.False(w.pnlStop.Visible)
+    End Sub
+
+    <Fact>
     Public Sub StopDuringTheWaitLeavesTheTagsSetAndNoImages()
         Dim w = Kaart()
         AddHandler w.pnlStop.VisibleChanged, Sub() If w.pnlStop.Visible Then w.btnStop.PerformClick()

@@ -110,6 +110,13 @@ Namespace Mono.WebKit
             Task.Run(Function() Open(url)).ContinueWith(Sub(t) control.BeginInvoke(New Action(Sub() Finish(url, t.Result))))
         End Sub
 
+        ' Mono's WebBrowser.Refresh drops the document and reloads it; Mono also calls it whenever the
+        ' control is enabled or disabled, as a modal dialog does. The page shown is kept and its load
+        ' finishes again.
+        Public Sub Reload(options As ReloadOption)
+            If page IsNot Nothing Then control.BeginInvoke(New Action(Sub() Finish(page.Html.Url, page.Html)))
+        End Sub
+
         Private Function Open(url As String) As AngleSharp.Dom.IDocument
             Dim context = BrowsingContext.[New](Configuration.Default.WithDefaultLoader().[With](Of Io.IResourceLoader)(Function(c) New ScriptLoader(c)).WithJs())
             Dim address As New Uri(url)
@@ -191,9 +198,14 @@ Namespace Mono.WebKit
             Me.Html = html
         End Sub
 
-        ' Mono's HtmlDocument.InvokeScript("C") sends "eval ('C()');".
+        ' Mono's HtmlDocument.InvokeScript("C") sends "eval ('C()');". As in a browser, a script error
+        ' gives nothing back to the caller.
         Public Function InvokeScript(script As String) As String
-            Return Convert.ToString(Html.ExecuteScript(script), Globalization.CultureInfo.InvariantCulture)
+            Try
+                Return Convert.ToString(Html.ExecuteScript(script), Globalization.CultureInfo.InvariantCulture)
+            Catch ex As System.Exception
+                Return Nothing
+            End Try
         End Function
 
         Public Function get_DocumentElement() As IElement
