@@ -64,7 +64,7 @@ Namespace Mono.WebKit
                 Dim result = If(method Is Nothing, If(type.IsValueType AndAlso type IsNot GetType(Void), Activator.CreateInstance(type), Nothing), method.Invoke(target, aanroep.Args))
                 Return New ReturnMessage(result, Nothing, 0, aanroep.LogicalCallContext, aanroep)
             Catch ex As TargetInvocationException
-                ' The script engine's own exceptions cannot pass the proxy, so their message is handed on.
+                ' AngleSharp's own exceptions cannot pass the proxy, so their message is handed on.
                 Return New ReturnMessage(New InvalidOperationException(ex.InnerException.Message), aanroep)
             End Try
         End Function
