@@ -234,5 +234,35 @@ Partial Class WebBrowser
     Friend WithEvents PictureBox194 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox195 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox196 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox197 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox198 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox199 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox200 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox201 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox202 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox203 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox204 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox205 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox206 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox207 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox208 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox209 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox210 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox211 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox212 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox213 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox214 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox215 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox216 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox217 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox218 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox219 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox220 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox221 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox222 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox223 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox224 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox225 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblWacht As System.Windows.Forms.Label
 
 End Class
