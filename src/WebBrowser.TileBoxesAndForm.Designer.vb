@@ -1,9 +1,9 @@
 Partial Public Class WebBrowser
     Inherits System.Windows.Forms.Form
 
-    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
-    'Può essere modificata in Progettazione Windows Form.  
-    'Non modificarla nell'editor del codice.
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart4()
         Me.PictureBox145.Location = New System.Drawing.Point(236, 236)
