@@ -34,7 +34,7 @@ Partial Class WebBrowser
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents btnLinks As System.Windows.Forms.Button
     Friend WithEvents btnOmhoog As System.Windows.Forms.Button
-    Friend WithEvents gtnOmlaag As System.Windows.Forms.Button
+    Friend WithEvents btnOmlaag As System.Windows.Forms.Button
     Friend WithEvents btnRechts As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel

@@ -245,7 +245,7 @@ Partial Class WebBrowser
         Me.btnOmhoog = New System.Windows.Forms.Button()
         Me.btnLinks = New System.Windows.Forms.Button()
         Me.btnRechts = New System.Windows.Forms.Button()
-        Me.gtnOmlaag = New System.Windows.Forms.Button()
+        Me.btnOmlaag = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.rbnM = New System.Windows.Forms.RadioButton()
         Me.rbnS = New System.Windows.Forms.RadioButton()
@@ -388,14 +388,14 @@ Partial Class WebBrowser
         Me.btnRechts.Size = New System.Drawing.Size(24, 24)
         Me.btnRechts.TabIndex = 5
         '
-        'gtnOmlaag
+        'btnOmlaag
         '
-        Me.gtnOmlaag.Image = Global.GoogleMapsTilesGrabber.My.Resources.Resources.PijlO
-        Me.gtnOmlaag.UseVisualStyleBackColor = True
-        Me.gtnOmlaag.Location = New System.Drawing.Point(176, 448)
-        Me.gtnOmlaag.Name = "gtnOmlaag"
-        Me.gtnOmlaag.Size = New System.Drawing.Size(24, 24)
-        Me.gtnOmlaag.TabIndex = 6
+        Me.btnOmlaag.Image = Global.GoogleMapsTilesGrabber.My.Resources.Resources.PijlO
+        Me.btnOmlaag.UseVisualStyleBackColor = True
+        Me.btnOmlaag.Location = New System.Drawing.Point(176, 448)
+        Me.btnOmlaag.Name = "btnOmlaag"
+        Me.btnOmlaag.Size = New System.Drawing.Size(24, 24)
+        Me.btnOmlaag.TabIndex = 6
         '
         'GroupBox2
         '
@@ -655,7 +655,7 @@ Partial Class WebBrowser
         Me.ToolTip1.SetToolTip(Me.btnOmhoog, "Blok omhoog / Block up")
         Me.ToolTip1.SetToolTip(Me.btnLinks, "Blok naar links / Block left")
         Me.ToolTip1.SetToolTip(Me.btnRechts, "Blok naar rechts / Block right")
-        Me.ToolTip1.SetToolTip(Me.gtnOmlaag, "Blok omlaag / Block down")
+        Me.ToolTip1.SetToolTip(Me.btnOmlaag, "Blok omlaag / Block down")
         '
         'FlowLayoutPanel1
         '

@@ -42,7 +42,7 @@ Partial Public Class WebBrowser
         Volgendeblok("B")
     End Sub
 
-    Private Sub gtnOmlaag_Click(sender As System.Object, e As System.EventArgs) Handles gtnOmlaag.Click
+    Private Sub btnOmlaag_Click(sender As System.Object, e As System.EventArgs) Handles btnOmlaag.Click
         Volgendeblok("O")
     End Sub
 

@@ -980,7 +980,7 @@ Partial Public Class WebBrowser
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(793, 485)
         Me.Controls.Add(Me.pnlStop)
-        Me.Controls.Add(Me.gtnOmlaag)
+        Me.Controls.Add(Me.btnOmlaag)
         Me.Controls.Add(Me.btnRechts)
         Me.Controls.Add(Me.btnOmhoog)
 

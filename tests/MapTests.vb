@@ -140,7 +140,7 @@ Public Class MapTests
     <Fact>
     Public Sub EachArrowMovesTheCentreFifteenTiles()
         Dim w = Kaart()
-        For Each stap In {Tuple.Create(w.btnOmhoog, 0, -15), Tuple.Create(w.gtnOmlaag, 0, 15), Tuple.Create(w.btnRechts, 15, 0), Tuple.Create(w.btnLinks, -15, 0)}
+        For Each stap In {Tuple.Create(w.btnOmhoog, 0, -15), Tuple.Create(w.btnOmlaag, 0, 15), Tuple.Create(w.btnRechts, 15, 0), Tuple.Create(w.btnLinks, -15, 0)}
             Dim voor = Tegel(w)
             stap.Item1.PerformClick()
             MapServer.Wacht(Function() w.WebBrowser1.Document IsNot Nothing)
