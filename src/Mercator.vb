@@ -17,7 +17,7 @@ Public Module Mercator
     ''' Each axis has 2^Zoom tiles; Fix truncates toward zero, e.g. lng 0 at zoom 1 gives X = 1.
     ''' </summary>
     Public Function LL2TileXY(ByVal lat As Double, ByVal lng As Double, ByVal Zoom As Integer) As Point
-        Dim sinLatitude As Double = Math.Sin(1 * Math.PI * lat / 180)
+        Dim sinLatitude As Double = Math.Sin(Math.PI * lat / 180)
         Dim tile As Point
         tile.X = Fix(((lng + 180) / 360) * 2 ^ Zoom)
         tile.Y = Fix((0.5 - (Math.Log((1 + sinLatitude) / (1 - sinLatitude))) / (4 * Math.PI)) * 2 ^ Zoom)

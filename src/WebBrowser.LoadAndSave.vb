@@ -170,8 +170,7 @@ Partial Public Class WebBrowser
             ' the panel needs at least 225 PictureBox controls. A tag such as "2100\1350" becomes
             ' the x\y part of the saved file path.
             For x As Integer = (kaartje.X - 7) To (kaartje.X + 7) Step 1
-                Dim LL As String = x.ToString() + "\" + y.ToString
-                FlowLayoutPanel1.Controls(teller).Tag = LL
+                FlowLayoutPanel1.Controls(teller).Tag = x.ToString() + "\" + y.ToString
                 teller = teller + 1
             Next
         Next

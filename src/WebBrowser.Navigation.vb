@@ -16,8 +16,7 @@ Partial Public Class WebBrowser
 
     Private Sub btnMap_Click(sender As System.Object, e As System.EventArgs) Handles btnMap.Click
         FolderBrowserDialog1.SelectedPath = txbMap.Text
-        Dim FBD = FolderBrowserDialog1.ShowDialog
-        If FBD = DialogResult.OK Then
+        If FolderBrowserDialog1.ShowDialog = DialogResult.OK Then
             txbMap.Text = FolderBrowserDialog1.SelectedPath
         End If
     End Sub
