@@ -56,13 +56,13 @@ Partial Public Class WebBrowser
         WebBrowser1.Document.InvokeScript("N")
         Dim MapLatLng = Split(CStr(WebBrowser1.Document.InvokeScript("C")), ";")
         Dim MapZoom As String = WebBrowser1.Document.InvokeScript("Z")
-        Dim LatLng, NewLatLng As Mercator.LatLng
+        Dim LatLng, MapCentre As Mercator.LatLng
         Dim XY As Point
         ' Script "C" must return "lat;lng" with dot decimals. Without a loaded map it returns
         ' nothing, and there is no block to move.
         If MapLatLng.Length < 2 Then Exit Sub
-        NewLatLng.Lat = Double.Parse(MapLatLng(0), System.Globalization.CultureInfo.InvariantCulture)
-        NewLatLng.Lng = Double.Parse(MapLatLng(1), System.Globalization.CultureInfo.InvariantCulture)
+        MapCentre.Lat = Double.Parse(MapLatLng(0), System.Globalization.CultureInfo.InvariantCulture)
+        MapCentre.Lng = Double.Parse(MapLatLng(1), System.Globalization.CultureInfo.InvariantCulture)
         ' Any direction other than B, O, R or L leaves XY at (0, 0).
         Select Case richting
             Case "B"
@@ -80,7 +80,7 @@ Partial Public Class WebBrowser
         End Select
         ' X stays at 128 and Y moves to 128 ± 3840 (15 × 256), or the reverse for left and right.
         ' Each step therefore shifts the view by 15 tiles of 256 px.
-        LatLng = Mercator.XY2LL(256, 256, XY, NewLatLng, MapZoom)
+        LatLng = Mercator.XY2LL(256, 256, XY, MapCentre, MapZoom)
         Dim NewTXY = Mercator.LL2TileXY(LatLng.Lat, LatLng.Lng, MapZoom)
 
         ' ToString follows the current culture, so a comma decimal is turned into a dot for the
